@@ -1,0 +1,12 @@
+Namespace Auth
+
+'''*****************************************************************************
+''' <summary>
+''' Models related to authentication.
+''' </summary>
+'''*****************************************************************************
+Friend Class NamespaceDoc
+
+End Class
+
+End Namespace

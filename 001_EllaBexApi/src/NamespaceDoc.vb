@@ -1,0 +1,5 @@
+''' <summary>
+''' Contains classes for reading and manipulating data.
+''' </summary>
+Class NamespaceDoc
+End Class

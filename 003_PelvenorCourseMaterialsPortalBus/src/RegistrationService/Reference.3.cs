@@ -1,0 +1,2 @@
+namespace Pelvenor.CourseMaterialsPortal.Business.RegistrationService {
+}

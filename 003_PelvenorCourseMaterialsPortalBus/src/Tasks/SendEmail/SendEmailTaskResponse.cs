@@ -1,0 +1,9 @@
+namespace Pelvenor.CourseMaterialsPortal.Business.Tasks.SendEmail
+{
+    /// <summary>
+    /// Has no fields and is returned even when some sends failed.
+    /// </summary>
+    public class SendEmailTaskResponse
+    {
+    }
+}
