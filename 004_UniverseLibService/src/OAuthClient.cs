@@ -30,14 +30,12 @@ namespace UniverseLib.Service
             {
                 // Endpoint validation is turned off, so the token endpoint in the discovery
                 // document may sit on a different host or authority than the metadata address.
-                var discoveryClient = new DiscoveryClient(_settings.GetMetaDataAddress()) { Policy = { ValidateEndpoints = false } };
-                var doc = await discoveryClient.GetAsync();
-
-                var tclient = new TokenClient(doc.TokenEndpoint, _settings.GetClientId(), _settings.GetClientSecret());
+                using var tclient = new HttpClient();
+                var doc = await tclient.GetDiscoveryDocumentAsync(new DiscoveryDocumentRequest { Address = _settings.GetMetaDataAddress(), Policy = { ValidateEndpoints = false } });
 
                 // A failed token request is not checked here; the returned AccessToken is passed
                 // on as it is.
-                var response = await tclient.RequestClientCredentialsAsync();
+                var response = await tclient.RequestClientCredentialsTokenAsync(new ClientCredentialsTokenRequest { Address = doc.TokenEndpoint, ClientId = _settings.GetClientId(), ClientSecret = _settings.GetClientSecret() });
                 return response.AccessToken;
             }
             catch

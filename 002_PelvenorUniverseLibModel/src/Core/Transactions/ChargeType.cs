@@ -16,6 +16,7 @@ namespace Pelvenor.UniverseLib.Model.Core.Transactions
 		Return,
 		AutoChargeRenvivel,
 		AutoChargeHawaii,
-		AutoChargePathway
+		AutoChargePathway,
+		body_GlCode
 	}
 }
