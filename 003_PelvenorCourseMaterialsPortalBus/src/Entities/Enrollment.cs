@@ -39,7 +39,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Entities
             PosVstId = postvstid;
             Total = total;
             DateCharged = chargeDate;
-            return Result.Ok();
+            return Result.Success();
         }
         
         /// <summary>

@@ -59,7 +59,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Factories
                 ? new List<Model.Block>() { Block.FullBlock, Block.FirstBlock }.ToArray()
                 : new List<Model.Block>() {Block.FirstBlock, Block.FullBlock, Block.SecondBlock}.ToArray();
 
-            return Result.Ok(returnVal);
+            return Result.Success(returnVal);
         }
 
         /// <summary>

@@ -6,7 +6,7 @@ using Pelvenor.CourseMaterialsPortal.Business.AccountingService;
 using Pelvenor.CourseMaterialsPortal.Business.PersonService;
 using Pelvenor.CourseMaterialsPortal.Business.RegistrationService;
 using Pelvenor.CourseMaterialsPortal.Business.Services;
-using Pelvenor.UniverseLib.Model.Core.Util;
+using System.ServiceModel.Description;
 using Refit;
 using UniverseLib.Service;
 using AccountingServiceClient = Pelvenor.CourseMaterialsPortal.Business.AccountingService.AccountingServiceClient;

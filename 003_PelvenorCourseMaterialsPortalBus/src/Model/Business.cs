@@ -137,6 +137,15 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Model
         public decimal Credits { get; set; }
         public string Term { get; set; }
         public Block Block { get; set; }
+
+        /// <summary>
+        /// Enrollment.Status as the enrollment sync writes it.
+        /// </summary>
+        public enum EEnrollmentStatus
+        {
+            Dropped = 0,
+            Enrolled = 1
+        }
     }
 
     public class Fixture
@@ -589,7 +598,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Model
         {
         }
 
-        public WorkItem(string term, Block[] blocks)
+        public WorkItem(string term, params Block[] blocks)
         {
             Term = term;
             Blocks = blocks;

@@ -101,7 +101,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.ChargeSubsidizedSt
         }
       }
       // Returns an empty success; outcomes show only in the console and logs.
-      return Result.Ok(new ChargeSubsidizedStudentsResponse());
+      return Result.Success(new ChargeSubsidizedStudentsResponse());
     }
 
     private async Task SendChargeCompletedEmails(ChargeStudentsResponse charges)

@@ -44,7 +44,7 @@ public class RefundSubsidizedStudentsRequest : IRequest<Result<RefundSubsidizedS
                 {
                     response.Message = "Nothing to process.";
                     Log.Information("No refunds found to be processed");
-                    return Result.Ok(response);
+                    return Result.Success(response);
                 }
 
                 // RefundEnrollmentsAsync only ever returns success; per-transaction outcomes come
@@ -88,7 +88,7 @@ public class RefundSubsidizedStudentsRequest : IRequest<Result<RefundSubsidizedS
                         response.FailedEnrollments = joinedList.Select(x => x.Enrollment).ToList();
                     }
 
-                    return Result.Ok(response);
+                    return Result.Success(response);
                 }
             }
             catch (Exception e)
@@ -97,7 +97,7 @@ public class RefundSubsidizedStudentsRequest : IRequest<Result<RefundSubsidizedS
                 return Result.Failure<RefundSubsidizedStudentsResponse>(e.Message);
             }
 
-            return Result.Ok(response);
+            return Result.Success(response);
         }
 
         private async Task SendCompletedRefundEvents(List<Enrollment> enrollmentsRefunded)
@@ -131,7 +131,7 @@ public class RefundSubsidizedStudentsRequest : IRequest<Result<RefundSubsidizedS
                 {
                     Console.WriteLine($"Request Refund for {request.TransactionId}");
 
-                    ReturnResponse? returnResponse = await _refundApi.ReturnTransactionAsync(request);
+                    TransactionReturn returnResponse = await _refundApi.ReturnTransactionAsync(request);
 
                     if (returnResponse.ReturnSuccess)
                         successfulRequests.Add(request);

@@ -10,6 +10,7 @@ using Pelvenor.CourseMaterialsPortal.Business.RegistrationService;
 using CSharpFunctionalExtensions;
 using MediatR;
 using Microsoft.EntityFrameworkCore;
+using Enrollment = Pelvenor.CourseMaterialsPortal.Business.Entities.Enrollment;
 
 namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncEnrollments
 {
@@ -107,7 +108,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncEnrollments
 
 				}
 				
-				return Result.Ok(new SyncEnrollmentsResponse());
+				return Result.Success(new SyncEnrollmentsResponse());
 			}
 
 			private void DropEnrollment(Enrollment enrollment)
@@ -171,7 +172,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncEnrollments
 					return Result.Failure(e.Message);
 				}
 
-				return Result.Ok();
+				return Result.Success();
 			}
 			
 			private Task<Result<List<EnrollmentModel>>> GetEnrollmentsForStudents(List<SubsidizedStudent> students)
