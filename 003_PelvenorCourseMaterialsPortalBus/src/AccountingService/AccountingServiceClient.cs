@@ -15,18 +15,6 @@ namespace Pelvenor.CourseMaterialsPortal.Business.AccountingService
 		{
 		}
 
-		public AccountingServiceClient(string endpointConfigurationName) : base(endpointConfigurationName)
-		{
-		}
-
-		public AccountingServiceClient(string endpointConfigurationName, string remoteAddress) : base(endpointConfigurationName, remoteAddress)
-		{
-		}
-
-		public AccountingServiceClient(string endpointConfigurationName, EndpointAddress remoteAddress) : base(endpointConfigurationName, remoteAddress)
-		{
-		}
-
 		public AccountingServiceClient(Binding binding, EndpointAddress remoteAddress) : base(binding, remoteAddress)
 		{
 		}
