@@ -14,13 +14,13 @@ namespace Pelvenor.CourseMaterialsPortal.Business
             _accountingService = accountingService;
         }
 
-        public virtual string GetBillTypeForSession(RegistrationService.AcademicSession session, string inumber)
+        public virtual string GetBillTypeForSession(PersonService.AcademicSession session, string inumber)
         {
             
             return _accountingService.GetChargedOrCurrentTuitionRateForTerm(inumber, session.SessionCode, session.Year).BillType;
         }
 
-        public virtual decimal? GetPerCreditTuitionRateForSession(RegistrationService.AcademicSession session, string inumber)
+        public virtual decimal? GetPerCreditTuitionRateForSession(PersonService.AcademicSession session, string inumber)
         {
             var tuition = _accountingService.GetChargedOrCurrentTuitionRateForTerm(inumber, session.SessionCode, session.Year);
             // The ONLNHIGH bill type never gets a per-credit rate, so callers must handle a null
@@ -32,12 +32,12 @@ namespace Pelvenor.CourseMaterialsPortal.Business
             return tuition.PerCreditAmount;
         }
 
-        public virtual AccountingService.TuitionRate GetTuitionRateForSession(RegistrationService.AcademicSession session, string inumber)
+        public virtual AccountingService.TuitionRate GetTuitionRateForSession(PersonService.AcademicSession session, string inumber)
         {
             return _accountingService.GetChargedOrCurrentTuitionRateForTerm(inumber, session.SessionCode, session.Year);
         }
 
-        public AccountingService.TuitionRate GetGeneralTuitionRateForSession(string billType, RegistrationService.AcademicSession session, int year)
+        public AccountingService.TuitionRate GetGeneralTuitionRateForSession(string billType, PersonService.AcademicSession session, int year)
         {
             // The year comes from the parameter, not from session.Year.
             return _accountingService.GetTuitionRate(billType, true, session.SessionCode, year);

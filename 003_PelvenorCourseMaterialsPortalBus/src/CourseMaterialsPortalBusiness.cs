@@ -2,6 +2,9 @@ using Pelvenor.CourseMaterialsPortal.Business.Entities;
 using Pelvenor.CourseMaterialsPortal.Business.Helpers;
 using Pelvenor.CourseMaterialsPortal.Business.Model;
 using Pelvenor.CourseMaterialsPortal.Business.RegistrationService;
+using AcademicSession = Pelvenor.CourseMaterialsPortal.Business.PersonService.AcademicSession;
+using PersonClass = Pelvenor.CourseMaterialsPortal.Business.PersonService.PersonClass;
+using Session = Pelvenor.CourseMaterialsPortal.Business.PersonService.Session;
 using PelvenorFedexLibrary;
 using PelvenorFedexLibrary.Requests;
 using log4net;
@@ -504,7 +507,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business
             year = "20" + year;
             var session = GetSessionFromTerm(term);
 
-            return client.GetAcademicSession(short.Parse(year), session);
+            return client.GetAcademicSession(short.Parse(year), (RegistrationService.Session)session);
         }
 
         /// <summary>
@@ -665,7 +668,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business
             Task<List<Services.AutoAccess.Ebook>> autoAccessEbooksTask = autoAccessService.GetEbook(term, "","","");
 
             AcademicSession session = GetSessionFromTerm(term, registrationClient);
-            List<PersonClass> registrations = registrationClient.GetPersonsClassesForTerm(session.Year, session.Session);
+            List<PersonClass> registrations = registrationClient.GetPersonsClassesForTerm(session.Year, (RegistrationService.Session)session.Session);
             Task<List<UniverseLib.Model.Core.AdoptionWithTextbook>> adoptionsTask = universeService.GetAdoptionsWithTextbooksForTermAsync(term);
 
             var providedMaterialsModelRecord = await providedMaterialsService.GetProvidedMaterialsAsync(term);

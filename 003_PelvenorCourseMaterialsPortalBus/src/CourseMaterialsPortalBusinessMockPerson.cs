@@ -1,6 +1,8 @@
 using System;
 using Pelvenor.CourseMaterialsPortal.Business.Model;
 using Pelvenor.CourseMaterialsPortal.Business.RegistrationService;
+using AcademicSession = Pelvenor.CourseMaterialsPortal.Business.PersonService.AcademicSession;
+using Session = Pelvenor.CourseMaterialsPortal.Business.PersonService.Session;
 
 namespace Pelvenor.CourseMaterialsPortal.Business
 {

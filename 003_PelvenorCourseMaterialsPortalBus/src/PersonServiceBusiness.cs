@@ -140,7 +140,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business
         /// Two round trips: resolve the internal ID, then fetch the home address. There is no
         /// handling here, so service faults reach the caller.
         /// </summary>
-        public Address GetPersonHomeAddressByInumber(string inumber)
+        public PersonService.Address GetPersonHomeAddressByInumber(string inumber)
         {
             var id = _personServiceClient.GetPersonId(new PersonIdentifier { INumber = inumber });
             return _personServiceClient.GetPersonAddress(id, AddressType.Home);

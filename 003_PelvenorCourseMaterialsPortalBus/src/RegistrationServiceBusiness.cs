@@ -1,5 +1,7 @@
 using System.Linq;
 using Pelvenor.CourseMaterialsPortal.Business.RegistrationService;
+using AcademicSession = Pelvenor.CourseMaterialsPortal.Business.PersonService.AcademicSession;
+using PersonClass = Pelvenor.CourseMaterialsPortal.Business.PersonService.PersonClass;
 using System.Collections.Generic;
 using Pelvenor.CourseMaterialsPortal.Business.Services;
 

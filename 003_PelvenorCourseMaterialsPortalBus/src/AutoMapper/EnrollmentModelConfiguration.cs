@@ -1,6 +1,8 @@
 using AutoMapper;
 using Pelvenor.CourseMaterialsPortal.Business.Model;
 using Pelvenor.CourseMaterialsPortal.Business.RegistrationService;
+using Session = Pelvenor.CourseMaterialsPortal.Business.PersonService.Session;
+using SubSession = Pelvenor.CourseMaterialsPortal.Business.PersonService.SubSession;
 
 namespace Pelvenor.CourseMaterialsPortal.Business.AutoMapper
 {

@@ -1,3 +1,4 @@
+using Pelvenor.CourseMaterialsPortal.Business.PersonService;
 namespace Pelvenor.CourseMaterialsPortal.Business.RegistrationService {
     using System;
     

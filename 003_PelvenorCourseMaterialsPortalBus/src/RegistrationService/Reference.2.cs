@@ -1,3 +1,4 @@
+using Pelvenor.CourseMaterialsPortal.Business.PersonService;
 namespace Pelvenor.CourseMaterialsPortal.Business.RegistrationService {
     [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0")]
     [System.SerializableAttribute()]

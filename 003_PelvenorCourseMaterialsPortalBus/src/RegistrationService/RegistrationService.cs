@@ -1,3 +1,4 @@
+using Pelvenor.CourseMaterialsPortal.Business.PersonService;
 using System;
 using System.CodeDom.Compiler;
 using System.ComponentModel;

@@ -1,3 +1,4 @@
+using Pelvenor.CourseMaterialsPortal.Business.PersonService;
 using System;
 using System.Collections.Generic;
 using System.ServiceModel;
@@ -10,18 +11,6 @@ namespace Pelvenor.CourseMaterialsPortal.Business.RegistrationService {
   public class RegistrationServiceClient : System.ServiceModel.ClientBase<Pelvenor.CourseMaterialsPortal.Business.RegistrationService.IRegistrationService>, Pelvenor.CourseMaterialsPortal.Business.RegistrationService.IRegistrationService {
 
     public RegistrationServiceClient() {
-    }
-
-    public RegistrationServiceClient(string endpointConfigurationName) : 
-        base(endpointConfigurationName) {
-    }
-
-    public RegistrationServiceClient(string endpointConfigurationName, string remoteAddress) : 
-        base(endpointConfigurationName, remoteAddress) {
-    }
-
-    public RegistrationServiceClient(string endpointConfigurationName, System.ServiceModel.EndpointAddress remoteAddress) : 
-        base(endpointConfigurationName, remoteAddress) {
     }
 
     public RegistrationServiceClient(System.ServiceModel.Channels.Binding binding, System.ServiceModel.EndpointAddress remoteAddress) : 

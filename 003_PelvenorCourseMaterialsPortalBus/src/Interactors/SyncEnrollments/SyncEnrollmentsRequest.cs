@@ -110,7 +110,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncEnrollments
 				return Result.Ok(new SyncEnrollmentsResponse());
 			}
 
-			private void DropEnrollment(Enrollment enrollment)
+			private void DropEnrollment(Entities.Enrollment enrollment)
 			{
 				enrollment.DateDropped = DateTime.Now;
 				enrollment.Status = (int) EnrollmentModel.EEnrollmentStatus.Dropped;
@@ -155,7 +155,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncEnrollments
 						{
 							foreach (var enrollmentModel in toBeAddedEnrollments)
 							{
-								var enrollment = _mapper.Map<Enrollment>(enrollmentModel);
+								var enrollment = _mapper.Map<Entities.Enrollment>(enrollmentModel);
 								enrollment.StudentId = student.SubsidizedStudentId;
 								enrollment.DateEnrolled = DateTime.Now;
 								enrollment.PosVstId = "";

@@ -100,7 +100,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncSubsidizedStud
 
                 if (termsResult.IsFailure) return Result.Failure<SyncSubsidizedStudentsFromCampusResponse>(termsResult.Error);
 
-                RegistrationService.AcademicSession session = null;
+                PersonService.AcademicSession session = null;
 
                 foreach (string term in termsResult.Value)
                 {
@@ -135,7 +135,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncSubsidizedStud
                     .Finally(x => Result.Success(termList)));
             }
 
-            public async Task ProcessEnrollmentsForSessionAsync(string term, RegistrationService.AcademicSession session)
+            public async Task ProcessEnrollmentsForSessionAsync(string term, PersonService.AcademicSession session)
             {
                 Log("Looking up enrolled students for [" + term + "] ...");
                 // Started before the database query so the two overlap. It is awaited when the
@@ -207,7 +207,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncSubsidizedStud
                 string billType,
                 Student student,
                 SubsidizedStudent subsidizedStudent,
-                RegistrationService.AcademicSession session,
+                PersonService.AcademicSession session,
                 string term)
             {
                 // Leaves the record unchanged when it is missing or its bill type matches,
@@ -238,7 +238,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncSubsidizedStud
             /// A rate at or below the cutoff counts as subsidized. With a cutoff of 46, a rate of
             /// 46 qualifies and 46.01 does not. Cache lookups are case-sensitive.
             /// </summary>
-            public async Task<bool> IsSubsidizedRateAsync(string billType, RegistrationService.AcademicSession session)
+            public async Task<bool> IsSubsidizedRateAsync(string billType, PersonService.AcademicSession session)
             {
                 // If we haven't already determined the bill type is a subsidized one
                 if (!AllBillTypes.Contains(billType))

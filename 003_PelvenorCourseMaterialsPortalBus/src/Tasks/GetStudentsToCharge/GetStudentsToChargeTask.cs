@@ -2,6 +2,7 @@ using Pelvenor.CourseMaterialsPortal.Business.AccountingService;
 using Pelvenor.CourseMaterialsPortal.Business.Entities;
 using Pelvenor.CourseMaterialsPortal.Business.Model;
 using Pelvenor.CourseMaterialsPortal.Business.RegistrationService;
+using SubSession = Pelvenor.CourseMaterialsPortal.Business.PersonService.SubSession;
 using Pelvenor.CourseMaterialsPortal.Business.Services;
 using Pelvenor.CourseMaterialsPortal.Business.Services.Adoption;
 using Pelvenor.CourseMaterialsPortal.Business.Tasks.GetTuitionRatesFromAccounting;
