@@ -111,7 +111,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncEnrollments
 				return Result.Success(new SyncEnrollmentsResponse());
 			}
 
-			private void DropEnrollment(Entities.Enrollment enrollment)
+			private void DropEnrollment(Enrollment enrollment)
 			{
 				enrollment.DateDropped = DateTime.Now;
 				enrollment.Status = (int) EnrollmentModel.EEnrollmentStatus.Dropped;
@@ -156,7 +156,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncEnrollments
 						{
 							foreach (var enrollmentModel in toBeAddedEnrollments)
 							{
-								var enrollment = _mapper.Map<Entities.Enrollment>(enrollmentModel);
+								var enrollment = _mapper.Map<Enrollment>(enrollmentModel);
 								enrollment.StudentId = student.SubsidizedStudentId;
 								enrollment.DateEnrolled = DateTime.Now;
 								enrollment.PosVstId = "";

@@ -9,6 +9,12 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Services.Adoption
     public class Semester
     {
         public string TermToUse { get; set; }
+        public DateTime RegistrationStartDate { get; set; }
+        public DateTime AddDropDate { get; set; }
+        public DateTime SecondBlockStartDate { get; set; }
+        public DateTime SecondBlockAddDropDate { get; set; }
+        public DateTime PullDate { get; set; }
+        public DateTime ShipDate { get; set; }
     }
 
     /// <summary>

@@ -11,5 +11,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Services.ProvidedMaterials
     {
         public string Inumber { get; set; }
         public string Isbn { get; set; }
+        public string Title { get; set; }
+        public string Author { get; set; }
     }
 }
