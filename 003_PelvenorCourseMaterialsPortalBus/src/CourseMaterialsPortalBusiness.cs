@@ -397,6 +397,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business
         {
             using (CourseMaterialsModel db = new CourseMaterialsModel())
             {
+                db.PortalTasks.Attach(task);
                 db.PortalTasks.Remove(task);
                 db.SaveChanges();
             }
@@ -406,6 +407,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business
         {
             using (CourseMaterialsModel db = new CourseMaterialsModel())
             {
+                tasks.ForEach(t => db.PortalTasks.Attach(t));
                 db.PortalTasks.RemoveRange(tasks);
                 db.SaveChanges();
             }
@@ -1288,7 +1290,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business
                 if (code)
                 {
                     var completetedTask = tasks.Where(x => x.Action == "EnterAddress" && x.Term == term && x.DateCompleted != null).ToList();
-                    if (!completetedTask.Any())
+                    if (completetedTask.Any())
                     {
                         DeletePortalTasks(completetedTask);
                     }
@@ -1588,6 +1590,8 @@ namespace Pelvenor.CourseMaterialsPortal.Business
                 {
                     throw new Exception("Student does not exist");
                 }
+                us.States.Add(state);
+                db.SaveChanges();
             }
         }
         #endregion

@@ -1,4 +1,6 @@
 using Microsoft.EntityFrameworkCore;
+using Microsoft.EntityFrameworkCore.ChangeTracking;
+using Pelvenor.CourseMaterialsPortal.Business.Model;
 
 
 namespace Pelvenor.CourseMaterialsPortal.Business.Entities
@@ -46,7 +48,11 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Entities
 
             modelBuilder.Entity<Enrollment>().HasOne(c => c.SubsidizedStudent).WithMany(s => s.Enrollments).IsRequired()
                 .HasForeignKey(fk => fk.StudentId);
-                
+
+            // The states are kept as their JSON text in the States column, as in CourseMaterialsModel.
+            modelBuilder.Entity<SubsidizedStudent>().Property(s => s.States).HasColumnName("States")
+                .HasConversion(v => v.Serialized, v => new StudentStateCollection { Serialized = v },
+                    new ValueComparer<StudentStateCollection>((a, b) => a.Serialized == b.Serialized, v => v.Serialized.GetHashCode(), v => new StudentStateCollection { Serialized = v.Serialized }));
 
 
             // IsUnicode(false) maps these to varchar, not nvarchar, columns; changing it alters

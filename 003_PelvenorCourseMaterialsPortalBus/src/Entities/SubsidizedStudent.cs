@@ -40,6 +40,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Entities
         public string Name { get; set; }
 
         public virtual List<Enrollment> Enrollments { get; set; }
+        public Model.StudentStateCollection States { get; set; } = new Model.StudentStateCollection();
 
         /// <summary>
         /// Term is a prefix match, so "24" also matches a Crf starting "243". Status 1, no charge
