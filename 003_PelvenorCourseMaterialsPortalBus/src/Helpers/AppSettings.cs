@@ -3,8 +3,8 @@ using UniverseLib.Service;
 namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
 {
   /// <summary>
-  /// Only ClientId, ClientSecret and MetadataAddress feed the interface getters. The API address is
-  /// fixed in GetApiUrl.
+  /// Only ClientId, ClientSecret, MetadataAddress and ApiUrl feed the interface getters; without an
+  /// ApiUrl, GetApiUrl gives the default API address.
   /// </summary>
   public class AppSettings : IUniverseServiceClientConfig
   {
@@ -20,7 +20,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
     public string ClientSecret { get; set; }
     public string GetApiUrl()
     {
-      return "https://api.campus.example/universe/v2";
+      return ApiUrl ?? "https://api.campus.example/universe/v2";
     }
 
     public string GetClientId()

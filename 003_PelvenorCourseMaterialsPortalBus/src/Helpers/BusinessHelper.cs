@@ -73,8 +73,8 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
     }
 
     /// <summary>
-    /// Only ClientId, ClientSecret and MetadataAddress are filled; every other setting is left
-    /// null.
+    /// Only ClientId, ClientSecret, MetadataAddress and ApiUrl are filled; every other setting is
+    /// left null.
     /// </summary>
     public static AppSettings GetAppSettings()
     {
@@ -82,7 +82,8 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
       {
         ClientId = ConfigurationManager.AppSettings["ClientId"],
         ClientSecret = ConfigurationManager.AppSettings["ClientSecret"],
-        MetadataAddress = "https://api.campus.example/.well-known/openid-configuration"
+        MetadataAddress = ConfigurationManager.AppSettings["MetadataAddress"] ?? "https://api.campus.example/.well-known/openid-configuration",
+        ApiUrl = ConfigurationManager.AppSettings["ApiUrl"]
       };
     }
   }

@@ -1,4 +1,5 @@
 using System;
+using System.Configuration;
 using System.Net;
 using System.Net.Http;
 using System.ServiceModel;
@@ -26,8 +27,13 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
         private const string AccountingServiceDevAddress = "net.tcp://soa.university.example/Accounting.Service/AccountingService.svc/tcpService";
         private const string AccountingServiceProdAddress = "net.tcp://soa.university.example/Accounting.Service/AccountingService.svc/tcpService";
 
+        private static readonly string PersonServiceAddress = ConfigurationManager.AppSettings["PersonServiceAddress"] ?? PersonServiceProdAddress;
+        private static readonly string RegistrationServiceAddress = ConfigurationManager.AppSettings["RegistrationServiceAddress"] ?? RegistrationServiceProdAddress;
+        private static readonly string AccountingServiceAddress = ConfigurationManager.AppSettings["AccountingServiceAddress"] ?? AccountingServiceProdAddress;
+
         private static readonly NetworkCredential Credential;
         private static readonly NetTcpBinding Binding;
+        private static readonly BasicHttpBinding HttpBinding;
         private static readonly HttpClient Client;
 
         public static ApiMessageHandlerDeprecated MessageHandler { get; set; }
@@ -57,6 +63,8 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
             // requires that.
             Binding.MaxReceivedMessageSize = 2147483647;
             Binding.MaxBufferSize = Int32.MaxValue;
+            // An http address (a stand-in service) gets plain SOAP over HTTP with the same limits.
+            HttpBinding = new BasicHttpBinding { MaxReceivedMessageSize = Binding.MaxReceivedMessageSize, MaxBufferSize = Binding.MaxBufferSize };
 
             // The HttpClient keeps this handler instance. Assigning MessageHandler later does not
             // change the handler used by Client.
@@ -64,9 +72,14 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
             MessageHandler.AppSettings = BusinessHelper.GetAppSettings(); 
             // One HttpClient is shared by every Refit proxy, so connections are reused instead of
             // opened per proxy.
-            Client = new HttpClient(MessageHandler) { BaseAddress = new Uri("https://apitemp.university.example") };
+            Client = new HttpClient(MessageHandler) { BaseAddress = new Uri(ConfigurationManager.AppSettings["ApiBaseAddress"] ?? "https://apitemp.university.example") };
         }
 
+
+        private static System.ServiceModel.Channels.Binding BindingFor(string address)
+        {
+            return address.StartsWith("http") ? HttpBinding : Binding;
+        }
 
         /// <summary>
         /// Gets the refit version of the Autoaccess API
@@ -117,7 +130,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
         /// </summary>
         public static PersonServiceClient GetPersonServiceClient()
         {
-            var client = new PersonServiceClient(Binding, new EndpointAddress(PersonServiceProdAddress));
+            var client = new PersonServiceClient(BindingFor(PersonServiceAddress), new EndpointAddress(PersonServiceAddress));
             client.ClientCredentials.Windows.ClientCredential = Credential;
 
             // The item limit is raised on every operation so large object graphs deserialize; it
@@ -138,7 +151,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
         /// </summary>
         public static AccountingServiceClient GetAccountingServiceClient()
         {
-            var client = new AccountingServiceClient(Binding, new EndpointAddress(AccountingServiceProdAddress));
+            var client = new AccountingServiceClient(BindingFor(AccountingServiceAddress), new EndpointAddress(AccountingServiceAddress));
             client.ClientCredentials.Windows.ClientCredential = Credential;
 
             foreach (var operation in client.Endpoint.Contract.Operations)
@@ -153,7 +166,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
 
         public static RegistrationServiceClient GetRegistrationServiceClient()
         {
-            var client = new RegistrationServiceClient(Binding, new EndpointAddress(RegistrationServiceProdAddress));
+            var client = new RegistrationServiceClient(BindingFor(RegistrationServiceAddress), new EndpointAddress(RegistrationServiceAddress));
             client.ClientCredentials.Windows.ClientCredential = Credential;
 
             foreach (var operation in client.Endpoint.Contract.Operations)
@@ -171,7 +184,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
         /// </summary>
         public static AccountingServiceClient GetAccountingServiceClient(string username, string password)
         {
-            var client = new AccountingServiceClient(Binding, new EndpointAddress(AccountingServiceProdAddress));
+            var client = new AccountingServiceClient(BindingFor(AccountingServiceAddress), new EndpointAddress(AccountingServiceAddress));
             client.ClientCredentials.Windows.ClientCredential = new NetworkCredential()
             {
                 UserName = username,
@@ -194,7 +207,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
         /// </summary>
         public static RegistrationServiceClient GetRegistrationServiceClient(string username, string password)
         {
-            var client = new RegistrationServiceClient(Binding, new EndpointAddress(RegistrationServiceProdAddress));
+            var client = new RegistrationServiceClient(BindingFor(RegistrationServiceAddress), new EndpointAddress(RegistrationServiceAddress));
             client.ClientCredentials.Windows.ClientCredential = new NetworkCredential()
             {
                 UserName = username,
