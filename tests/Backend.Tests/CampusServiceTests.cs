@@ -90,7 +90,7 @@ public class CampusServiceTests
     public void RegistrationInformation()
     {
         Assert.Equal(new[] { "111111111", "222222222", "333333333", "444444444" }, _business.GetAllEnrolledStudents(Fall2024).OrderBy(i => i));
-        Assert.Empty(_business.GetAllEnrolledStudents(new AcademicSession { Year = 2025, Session = Session.Winter }));
+        Assert.Equal("333333333", Assert.Single(_business.GetAllEnrolledStudents(new AcademicSession { Year = 2025, Session = Session.Winter })));
         Assert.Equal(4, _business.GetBillTypes().Count);
         Assert.Equal(new[] { "MATH 108", "BIO  101" }, _business.GetCurrentClassesForStudent("111111111").Select(c => c.ClassSection.Course.CourseNumber));
         Assert.Equal("ONLNRATE", Assert.Single(_business.GetAcademicSessionsForCurrentSession(new List<string> { "222222222" })).BillingType);
