@@ -18,6 +18,7 @@ public class Seed
     public List<SeedAdoption> Adoptions { get; set; } = new();
     public List<SeedEbook> Ebooks { get; set; } = new();
     public List<SeedProvidedMaterial> ProvidedMaterials { get; set; } = new();
+    public SeedEllaBex EllaBex { get; set; } = new();
 
     public static Seed Load(string path) => JsonSerializer.Deserialize<Seed>(File.ReadAllText(path), new JsonSerializerOptions
     {

@@ -17,6 +17,7 @@ public static class StandInServer
         Soap.Map<IRegistrationService>(app, "/registration", new RegistrationStandIn(seed));
         Soap.Map<IAccountingService>(app, "/accounting", new AccountingStandIn(seed));
         RestApis.Map(app, seed);
+        EllaBexApi.Map(app, seed);
         return app;
     }
 }

@@ -2,6 +2,7 @@ using log4net;
 using Newtonsoft.Json;
 using System;
 using System.Collections.Generic;
+using System.Configuration;
 using System.Net.Http;
 using System.Net.Http.Headers;
 using System.Threading.Tasks;
@@ -14,9 +15,9 @@ namespace Pelvenor.CourseMaterialsPortal.Business.EllaBex
     /// </summary>
     public class EllaBexRequest
     {
-        private const string ApiKey = @"YOUR-ELLABEX-WEB-SERVICES-KEY";
-        private const string ApiBeid = @"YOUR-ELLABEX-BEID";
-        private const string LocationOrigin = @"https://td.university.example/";
+        private static readonly string ApiKey = ConfigurationManager.AppSettings["EllaBexWebServicesKey"] ?? @"YOUR-ELLABEX-WEB-SERVICES-KEY";
+        private static readonly string ApiBeid = ConfigurationManager.AppSettings["EllaBexBeid"] ?? @"YOUR-ELLABEX-BEID";
+        private static readonly string LocationOrigin = ConfigurationManager.AppSettings["EllaBexAddress"] ?? @"https://td.university.example/";
         private const string WebApiBasePathname = @"TDWebApi/api/";
         private readonly ILog logger = LogManager.GetLogger(typeof(EllaBexRequest));
 
