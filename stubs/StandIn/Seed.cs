@@ -19,6 +19,7 @@ public class Seed
     public List<SeedEbook> Ebooks { get; set; } = new();
     public List<SeedProvidedMaterial> ProvidedMaterials { get; set; } = new();
     public SeedEllaBex EllaBex { get; set; } = new();
+    public List<Pelvenor.UniverseLib.Model.Core.Transactions.Fee> Fees { get; set; } = new();
 
     public static Seed Load(string path) => JsonSerializer.Deserialize<Seed>(File.ReadAllText(path), new JsonSerializerOptions
     {

@@ -111,7 +111,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Common
             {
                 _stopWatch.Stop();
 
-                string time = ("\nTook " + _stopWatch.Elapsed.Minutes.ToString() + " minutes\n");
+                string time = ("\nTook " + ((int)_stopWatch.Elapsed.TotalMinutes).ToString() + " minutes\n");
                 // The duration line is placed at the front of the email body, ahead of every
                 // entry.
                 LogData.Insert(0, time);

@@ -29,14 +29,14 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Factories
         private string _subject_template = "Subsidized Course Material"; // charge or refund will be appended to this
 
         /// <summary>
-        /// relative to executing directory ".\\... "
+        /// relative to the executing directory
         /// </summary>
-        private string _bodyTemplateChargeFile = "\\SubsidizedChargeEmail.html";
+        private string _bodyTemplateChargeFile = "SubsidizedChargeEmail.html";
 
         /// <summary>
-        /// relative to executing directory ".\\... "
+        /// relative to the executing directory
         /// </summary>
-        private string _bodyTemplateRefundFile = "\\SubsidizedRefundEmail.html";
+        private string _bodyTemplateRefundFile = "SubsidizedRefundEmail.html";
 
         /// <summary>
         /// Both templates are read eagerly from the application base directory. A missing file
@@ -45,13 +45,13 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Factories
         /// </summary>
         public PushEmailRequestFactory()
         {
-            string path = AppDomain.CurrentDomain.BaseDirectory + _bodyTemplateChargeFile;
+            string path = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, _bodyTemplateChargeFile);
             if (!File.Exists(path))
                 throw new FileNotFoundException("Could not find file for SubsidizedChargeEmail");
 
             _body_template_charge = File.ReadAllText(path);
 
-            path = AppDomain.CurrentDomain.BaseDirectory + _bodyTemplateRefundFile;
+            path = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, _bodyTemplateRefundFile);
             if (!File.Exists(path))
                 throw new FileNotFoundException("Could not find file for SubsidizedRefundEmail");
 

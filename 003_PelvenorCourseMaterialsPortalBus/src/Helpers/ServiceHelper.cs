@@ -124,6 +124,16 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
             return RestService.For<IInternationalService>(Client);
         }
 
+        public static IStoreEmailService GetStoreEmailService()
+        {
+            return RestService.For<IStoreEmailService>(Client);
+        }
+
+        public static IUniverseRefundClient GetUniverseRefundClient()
+        {
+            return RestService.For<IUniverseRefundClient>(Client);
+        }
+
         /// <summary>
         /// Each call builds a new client that the caller owns and must close. It uses the shared
         /// service credential.

@@ -1,41 +1,24 @@
-using System.Data.Entity;
-using System.Data.Entity.Core.Common;
-using System.Data.Entity.Infrastructure;
 using System.Data.SQLite;
-using System.Data.SQLite.EF6;
 using Microsoft.EntityFrameworkCore;
 using Pelvenor.CourseMaterialsPortal.Business.Entities;
 using Pelvenor.CourseMaterialsPortal.Business.Helpers;
+using Pelvenor.CourseMaterialsPortal.ChargeService;
 
 namespace Backend.Tests.Host;
 
-// The host's part: EF6 on SQLite, registered once in the host's own assembly.
-public class SqliteConfiguration : DbConfiguration
-{
-    public SqliteConfiguration()
-    {
-        SetProviderFactory("System.Data.SQLite", SQLiteFactory.Instance);
-        SetProviderServices("System.Data.SQLite", (DbProviderServices)SQLiteProviderFactory.Instance.GetService(typeof(DbProviderServices)));
-        SetDefaultConnectionFactory(new SqlCeConnectionFactory("System.Data.SQLite"));
-    }
-}
-
-// A fresh database file made from 003's shipped schema.
+// A fresh database file made from 003's shipped schema, with EF6 on SQLite registered as the
+// charge service registers it.
 public static class TestDatabase
 {
     static readonly object Gate = new();
-    static bool _configured;
 
     public static void Reset()
     {
         lock (Gate)
         {
-            if (!_configured)
-            {
-                DbConfiguration.SetConfiguration(new SqliteConfiguration());
-                _configured = true;
-            }
+            SqliteConfiguration.Register();
             SQLiteConnection.ClearAllPools();
+            Microsoft.Data.Sqlite.SqliteConnection.ClearAllPools();
             var connectionString = BusinessHelper.DevelopmentConnectionString;
             File.Delete(new SQLiteConnectionStringBuilder(connectionString).DataSource);
             using var connection = new SQLiteConnection(connectionString);

@@ -137,7 +137,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.ChargeStudents
           presenter.AnnounceMessage("Charged " + student.AmountToCharge + " to " + student.Inumber + " Id: " +
         results.PointOfSaleService.VstId);
         }
-        _totalChargeAmount += student.AmountToCharge;
+        _totalChargeAmount += results.GoodCharge ? student.AmountToCharge : 0;
 
       }
 

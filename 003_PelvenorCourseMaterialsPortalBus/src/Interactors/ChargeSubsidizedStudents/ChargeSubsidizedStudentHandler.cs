@@ -88,6 +88,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.ChargeSubsidizedSt
             if (chargeResponse.IsSuccess)
             {
               await ProcessChargeResultsAsync(chargeResponse.Value, enrollmentList);
+              await SendChargeCompletedEmails(chargeResponse.Value);
             }
             else
             {

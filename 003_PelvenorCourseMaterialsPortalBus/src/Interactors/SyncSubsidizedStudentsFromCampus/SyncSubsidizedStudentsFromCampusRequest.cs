@@ -291,6 +291,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncSubsidizedStud
 
             public void Log(string message)
             {
+                Serilog.Log.Information(message);
             }
 
             public void ExportInternationalStudentsToReservations()

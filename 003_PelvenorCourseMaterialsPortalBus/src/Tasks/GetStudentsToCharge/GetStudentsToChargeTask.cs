@@ -156,6 +156,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Tasks.GetStudentsToCharge
                 Name = x.Name,
                 BillType = x.BillType,
                 Email = x.EmailAddress + "@university.example",
+                Crf = term + ".",
             }).ToList();
 
             return chargeList;

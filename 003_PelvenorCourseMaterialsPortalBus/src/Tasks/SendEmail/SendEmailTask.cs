@@ -2,6 +2,7 @@ using Pelvenor.CourseMaterialsPortal.Business.Factories;
 using Pelvenor.CourseMaterialsPortal.Business.Model;
 using Newtonsoft.Json;
 using RabbitMQ.Client;
+using System.Configuration;
 using System.Text;
 using System.Threading.Tasks;
 using System;
@@ -15,10 +16,10 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Tasks.SendEmail
     public class SendEmailTask: ITaskAsync<SendEmailTaskRequest, SendEmailTaskResponse>
     {
         private IRabbitFactory _rabbitFactory;
-        const string RABBIT_SERVER = @"10.9.163.98";
-        const string VHOST = "CourseMaterial";
-        const string NAME = "CourseMaterials";
-        const string P = "YOUR-RABBITMQ-PASSWORD";
+        static readonly string RABBIT_SERVER = ConfigurationManager.AppSettings["RabbitHost"] ?? @"10.9.163.98";
+        static readonly string VHOST = ConfigurationManager.AppSettings["RabbitVirtualHost"] ?? "CourseMaterial";
+        static readonly string NAME = ConfigurationManager.AppSettings["RabbitUser"] ?? "CourseMaterials";
+        static readonly string P = ConfigurationManager.AppSettings["RabbitPassword"] ?? "YOUR-RABBITMQ-PASSWORD";
         public SendEmailTask(IRabbitFactory rabbitFactory)
         {
             _rabbitFactory = rabbitFactory;
