@@ -11,6 +11,7 @@ using Pelvenor.CourseMaterialsPortal.Business.Common;
 using Pelvenor.CourseMaterialsPortal.Business.Entities;
 using Pelvenor.CourseMaterialsPortal.Business.Factories;
 using Pelvenor.CourseMaterialsPortal.Business.Helpers;
+using Pelvenor.CourseMaterialsPortal.Business.Interactors.ChargeStudents;
 using Pelvenor.CourseMaterialsPortal.Business.Interactors.ChargeSubsidizedStudents;
 using Pelvenor.CourseMaterialsPortal.Business.Interactors.RefundSubsidizedStudents;
 using Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncEnrollments;
@@ -39,9 +40,10 @@ namespace Pelvenor.CourseMaterialsPortal.ChargeService
         {
             SqliteConfiguration.Register();
             using var services = BuildServices();
-            using (var sink = new SeriEmailSink(new EmailLogService(ServiceHelper.GetStoreEmailService())))
+            using var sink = new SeriEmailSink(new EmailLogService(ServiceHelper.GetStoreEmailService()));
+            Log.Logger = new LoggerConfiguration().WriteTo.Sink(sink).CreateLogger();
+            try
             {
-                Log.Logger = new LoggerConfiguration().WriteTo.Sink(sink).CreateLogger();
                 var commands = Commands(services);
                 var command = commands.FirstOrDefault(x => x.Argument == args.FirstOrDefault());
                 if (command == null)
@@ -51,8 +53,12 @@ namespace Pelvenor.CourseMaterialsPortal.ChargeService
                     return 1;
                 }
                 await command.MethodToCall(args);
+                return 0;
             }
-            return 0;
+            finally
+            {
+                Log.CloseAndFlush();
+            }
         }
 
         private static List<Arg> Commands(ServiceProvider services)
@@ -87,14 +93,19 @@ namespace Pelvenor.CourseMaterialsPortal.ChargeService
                 }),
                 new Arg("charge-ten-percent", "charge ten percent to the active semester, or to term=TERM block=BLOCK[,BLOCK]", async args =>
                 {
+                    ChargeStudentsResponse charged;
                     if (Arg.GetArgument(args, "term") == null)
                     {
-                        Report(await ActivatorUtilities.CreateInstance<ChargeTenPercentActiveSemesterTask>(services).RunAsync(new ChargeTenPercentActiveSemesterTaskRequest()));
-                        return;
+                        var active = await ActivatorUtilities.CreateInstance<ChargeTenPercentActiveSemesterTask>(services).RunAsync(new ChargeTenPercentActiveSemesterTaskRequest());
+                        Report(active);
+                        charged = active.IsSuccess ? active.Value.ChargeResults : null;
                     }
-                    var response = await ActivatorUtilities.CreateInstance<ChargeTenPercentTask>(services)
-                        .RunAsync(new ChargeTenPercentTaskRequest { Semester = await Semester(adoption, args), Blocks = Blocks(args) });
-                    Log.Information("Charged {Count} students", response.ChargeResults?.CountGoodCharges ?? 0);
+                    else
+                    {
+                        charged = (await ActivatorUtilities.CreateInstance<ChargeTenPercentTask>(services)
+                            .RunAsync(new ChargeTenPercentTaskRequest { Semester = await Semester(adoption, args), Blocks = Blocks(args) })).ChargeResults;
+                    }
+                    Log.Information("Charged {Count} students, {Failed} not charged", charged?.CountGoodCharges ?? 0, charged?.CountFailedCharges ?? 0);
                 }),
                 new Arg("email-ten-percent", "queue the ten-percent notices of term=TERM (default: active) block=BLOCK[,BLOCK] (default: all)", async args =>
                 {

@@ -11,6 +11,8 @@ public static class StandInServer
     {
         var builder = WebApplication.CreateBuilder(args);
         builder.Logging.SetMinimumLevel(LogLevel.Warning);
+        // Refit's clients send enums by name.
+        builder.Services.ConfigureHttpJsonOptions(x => x.SerializerOptions.Converters.Add(new System.Text.Json.Serialization.JsonStringEnumConverter()));
         var seed = Seed.Load(builder.Configuration["seed"] ?? Path.Combine(AppContext.BaseDirectory, "seed.json"));
         var app = builder.Build();
         Soap.Map<IPersonService>(app, "/person", new PersonStandIn(seed));
