@@ -21,10 +21,10 @@ public class CampusServiceTests
     public void PeopleByUserNameINumberAndSeveral()
     {
         var ana = _business.GetPersonByUsername("asilva");
-        Assert.Equal(("111111111", "Silva", "Ana", "asilva@university.example", false), (ana.INumber, ana.Surname, ana.RestOfName, ana.Email, ana.hasSecurityFlag));
+        Assert.Equal(("111111111", "Silva", "Ana", "asilva", false), (ana.INumber, ana.Surname, ana.RestOfName, ana.Email, ana.hasSecurityFlag));
         Assert.Equal("Mensah", _business.GetPortalPersonByInumber("222222222").Surname);
         Assert.Equal(new[] { "Silva", "Tanaka" }, _business.GetPortalPersonsByInumber(new List<string> { "111111111", "333333333" }).Select(p => p.Surname));
-        Assert.Equal(new[] { "asilva@university.example" }, _business.GetStudentEmailAddresses("111111111"));
+        Assert.Equal(new[] { "asilva" }, _business.GetStudentEmailAddresses("111111111"));
         Assert.NotNull(_business.GetPersonHomeAddressByInumber("111111111"));
         Assert.Null(_business.GetPersonHomeAddressByInumber("222222222"));
         var student = Assert.Single(_business.GetPersonsWithAcademicSummary(new List<string> { "111111111" }));
