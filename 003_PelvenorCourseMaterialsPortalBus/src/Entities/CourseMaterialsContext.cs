@@ -48,7 +48,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Entities
 
             modelBuilder.Entity<Enrollment>().HasOne(c => c.SubsidizedStudent).WithMany(s => s.Enrollments).IsRequired()
                 .HasForeignKey(fk => fk.StudentId);
-
+                
             // The states are kept as their JSON text in the States column, as in CourseMaterialsModel.
             modelBuilder.Entity<SubsidizedStudent>().Property(s => s.States).HasColumnName("States")
                 .HasConversion(v => v.Serialized, v => new StudentStateCollection { Serialized = v },
