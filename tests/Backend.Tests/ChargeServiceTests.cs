@@ -169,6 +169,8 @@ public class ChargeServiceTests
         Assert.Equal("asilva@university.example", (string)notice["EmailList"][0]);
         Assert.Contains("Ana Silva", (string)notice["Body"]);
         Assert.Contains("Fall 2024", (string)notice["Body"]);
+        Assert.Contains("<TD>27</TD><TD>Ten Percent Materials Charge</TD>", (string)notice["Body"]);
+        Assert.DoesNotMatch("#[A-Za-z_]+#", (string)notice["Body"]);
     }
 
     [Fact]

@@ -104,6 +104,7 @@ public class RestServiceTests
         await _business.UpdateStudentStatusAsync(priya, "243");
         Assert.Empty(_business.GetTasksByInumber("333333333", "243"));
         await Assert.ThrowsAsync<Exception>(() => _business.UpdateStudentStatusAsync(null, "243"));
+        Assert.Equal("Term does not exist", (await Assert.ThrowsAsync<Exception>(() => _business.UpdateStudentStatusAsync(priya, "999"))).Message);
     }
 
     [Fact]

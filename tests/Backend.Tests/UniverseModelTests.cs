@@ -206,4 +206,15 @@ public class UniverseModelAutoAccessTests
         Assert.Equal("VST-9", result.PosVstId);
         Assert.Equal(12.3m, result.Total);
     }
+
+    [Fact]
+    public async Task ChargeResponseIsReadByTheClientsSerializer()
+    {
+        var json = "{\"accountsCharged\":[{\"iNumber\":\"111111111\",\"accountCharged\":\"AR-1\",\"posVstId\":\"VST-1\",\"total\":12.5}," +
+            "{\"iNumber\":\"222222222\",\"accountCharged\":\"AR-2\",\"posVstId\":\"VST-2\",\"total\":30}],\"failedAccounts\":[],\"skippedAccounts\":[]}";
+        var response = await new Refit.RefitSettings().ContentSerializer.FromHttpContentAsync<AutoAccessChargeResponse>(new StringContent(json));
+
+        Assert.Equal(new[] { ("111111111", "AR-1", "VST-1", 12.5m), ("222222222", "AR-2", "VST-2", 30m) },
+            response.AccountsCharged.Select(a => (a.INumber, a.AccountCharged, a.PosVstId, a.Total)));
+    }
 }

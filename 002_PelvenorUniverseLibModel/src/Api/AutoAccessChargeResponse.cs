@@ -23,6 +23,10 @@ namespace Pelvenor.UniverseLib.Model.Api
 
   public class AccountChargeResult
   {
+    public AccountChargeResult()
+    {
+    }
+
     /// <summary>
     /// Reads PointOfSale without a null check; the double total is converted to decimal, so a value
     /// like 12.3 may carry binary rounding.

@@ -15,8 +15,9 @@ using AccountingServiceClient = Pelvenor.CourseMaterialsPortal.Business.Accounti
 namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
 {
     /// <summary>
-    /// Static source of the WCF clients and Refit proxies. All of them share one binding, one
-    /// domain credential and one HttpClient, which are built once in the static constructor.
+    /// Static source of the WCF clients and Refit proxies. They share one binding per address
+    /// scheme (net.tcp or http), one domain credential and one HttpClient, which are built once in
+    /// the static constructor.
     /// </summary>
     public class ServiceHelper
     {

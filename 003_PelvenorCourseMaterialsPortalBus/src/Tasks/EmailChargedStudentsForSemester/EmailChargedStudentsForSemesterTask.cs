@@ -32,14 +32,15 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Tasks.EmailChargedStudentsForS
 
             var body = GetEmailBody();
             // The term name is filled in once for all mails, and a null name becomes empty. #Name#
-            // is replaced per student below.
+            // and #CHARGE_TABLE# are replaced per student below.
             body = body.Replace("#TERM#", TermService.GetTermNameFromTerm(request.Semester.TermToUse) ?? "");
             var emailRequestList = new List<SendEmailRequest>();
             foreach(var charge in db.Valid)
             {
                 var emailRequest = new SendEmailRequest()
                 {
-                    Body = body.Replace("#Name#", charge.Name),
+                    Body = body.Replace("#Name#", charge.Name)
+                        .Replace("#CHARGE_TABLE#", $"<TR><TD>{charge.AmountToCharge.ToString("0.##")}</TD><TD>Ten Percent Materials Charge</TD></TR>\n"),
                     EmailList = new string[] { charge.Email },
                     SendingName = "books@university.example",
                     Subject = "Ten Percent Materials Charge"
