@@ -95,6 +95,22 @@ public class UniverseModelBookTests
     {
         Assert.True(new Book { NewClass = newClass, Title = title }.IsDigital);
     }
+
+    [Fact]
+    public void BooksSortByIsbn()
+    {
+        var books = new List<Book> { new("9780000000003"), new("9780000000001"), new("9780000000002") };
+        books.Sort();
+        Assert.Equal(new[] { "9780000000001", "9780000000002", "9780000000003" }, books.Select(b => b.Isbn));
+    }
+
+    [Fact]
+    public void BookWithOnlyAnIsbnIsSerialized()
+    {
+        var json = System.Text.Json.JsonSerializer.Serialize(new Book("9780000000001"));
+        Assert.Contains("\"IsDigital\":false", json);
+        Assert.Contains("\"IsNoTextRequired\":false", json);
+    }
 }
 
 // M2: AdoptionsWithTextbookMetadata (002 Api/).

@@ -99,24 +99,23 @@ namespace Pelvenor.UniverseLib.Model.Core
         }
 
         /// <summary>
-        /// Returns only 0 or -1, never 1, so this cannot give a consistent sort order; it only
-        /// tells equal ISBNs apart. Throws if Isbn is null.
+        /// Orders books by ISBN using an ordinal string comparison; equal ISBNs compare as 0.
         /// </summary>
         public int CompareTo(Book that)
         {
-            if (Isbn.Equals(that.Isbn))
+            if (string.Equals(Isbn, that.Isbn))
             {
                 return 0;
             }
-            return -1;
+            return string.CompareOrdinal(Isbn, that.Isbn);
         }
         public int Compare(Book a, Book b)
         {
-            if (a.Isbn.Equals(b.Isbn))
+            if (string.Equals(a.Isbn, b.Isbn))
             {
                 return 0;
             }
-            return -1;
+            return string.CompareOrdinal(a.Isbn, b.Isbn);
         }
         /// <summary>
         /// An ISBN in any of the four lists counts as no text required; so does an author of "ntr"
@@ -133,8 +132,7 @@ namespace Pelvenor.UniverseLib.Model.Core
             {
                 return true;
             }
-            // Throws if Author is null and the ISBN is in none of the lists.
-            if (Author.ToLower().Equals("ntr"))
+            if (Author != null && Author.ToLower().Equals("ntr"))
             {
                 return true;
             }
@@ -153,13 +151,13 @@ namespace Pelvenor.UniverseLib.Model.Core
             return _offCampusList.Contains(Isbn);
         }
         /// <summary>
-        /// True for the listed new class codes or a title containing CARD, ETEXT or CONNECT; throws
-        /// if Title is null.
+        /// True for the listed new class codes or a title containing CARD, ETEXT or CONNECT; a null
+        /// Title counts as empty.
         /// </summary>
         public bool GetIsDigital()
         {
             var textExpressClassCodes = new[] { "205", "220", "206", "207" };
-            var title = Title.ToUpper();
+            var title = (Title ?? string.Empty).ToUpper();
             if (textExpressClassCodes.Contains(NewClass) || title.Contains("CARD") || title.Contains("ETEXT") || title.Contains("CONNECT"))
             {
                 return true;
