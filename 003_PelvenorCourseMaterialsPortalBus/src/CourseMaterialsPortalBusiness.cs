@@ -1271,6 +1271,10 @@ namespace Pelvenor.CourseMaterialsPortal.Business
 
             var enrolledCourses =
                 await GetStudentEnrolledCourseStatusAsync(student.Inumber, term);
+            if (enrolledCourses == null)
+            {
+                return;
+            }
 
             // Counts only books still missing. Books already provided do not require an address.
             bool hasPhysicalBooks = enrolledCourses.Any(x => x.MissingIsbnList.Count > 0);
