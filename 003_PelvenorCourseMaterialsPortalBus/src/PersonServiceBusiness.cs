@@ -62,6 +62,10 @@ namespace Pelvenor.CourseMaterialsPortal.Business
         private PortalPerson BuildPortalPerson(Person person, string faultText)
         {
             var portalPerson = BuildPortalPerson(person);
+            if (portalPerson == null)
+            {
+                return null;
+            }
             portalPerson.hasSecurityFlag = true;
             portalPerson.SecurityFlag = faultText;
 
