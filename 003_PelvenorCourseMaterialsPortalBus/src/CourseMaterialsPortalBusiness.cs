@@ -854,6 +854,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business
         private PortalPerson BuildPortalPerson(PersonService.Person person, string faultText)
         {
             PortalPerson portalPerson = BuildPortalPerson(person);
+            if (portalPerson == null) { return null; }
             portalPerson.hasSecurityFlag = true;
             portalPerson.SecurityFlag = faultText;
             return portalPerson;
