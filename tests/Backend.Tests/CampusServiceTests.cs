@@ -9,7 +9,8 @@ using Code = Pelvenor.CourseMaterialsPortal.Business.RegistrationService.Code;
 
 namespace Backend.Tests;
 
-// P4, P9, P10 and the registration side of P7 through ServiceHelper's clients and the SOAP stand-in.
+// People, tuition and bill types, registration information and the registration side of terms
+// through ServiceHelper's clients and the SOAP stand-in.
 public class CampusServiceTests
 {
     readonly CourseMaterialsPortalBusiness _business = new();

@@ -12,7 +12,7 @@ using Enrollment = Pelvenor.CourseMaterialsPortal.Business.Entities.Enrollment;
 
 namespace Backend.Tests;
 
-// B1-B7: the charge service's commands, run through its own start against the stand-ins, a
+// The charge service's commands, run through its own start against the stand-ins, a
 // database made from the schema and RabbitMQ.
 [Collection("Database")]
 public class ChargeServiceTests

@@ -181,7 +181,7 @@ public class EnrolledCourseStatusTests
     }
 }
 
-// P2: address validation through the courier stand-in library.
+// Address validation through the courier stand-in library.
 public class AddressValidationTests
 {
     [Fact]

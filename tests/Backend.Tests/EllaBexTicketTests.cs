@@ -7,7 +7,7 @@ using Pelvenor.CourseMaterialsPortal.Business.Model;
 
 namespace Backend.Tests;
 
-// P16: the international flat-rate ticket on the EllaBex stand-in, and its state on the student.
+// The international flat-rate ticket on the EllaBex stand-in, and its state on the student.
 [Collection("Database")]
 public class EllaBexTicketTests
 {

@@ -9,7 +9,8 @@ using UniverseLib.Service;
 
 namespace Backend.Tests;
 
-// P7, P8, P15, GetSubsidizedCutOffRateTask and U1 through ServiceHelper's clients and the REST stand-in.
+// Terms and semesters, course-material status, the address task, GetSubsidizedCutOffRateTask and the
+// Universe client through ServiceHelper's clients and the REST stand-in.
 [Collection("Database")]
 public class RestServiceTests
 {

@@ -3,7 +3,7 @@ using Pelvenor.UniverseLib.Model.Core;
 
 namespace Backend.Tests;
 
-// M1: Book prices and flags (002 Core/Book.cs).
+// Book prices and flags (002 Core/Book.cs).
 public class UniverseModelBookTests
 {
     [Fact]
@@ -113,7 +113,7 @@ public class UniverseModelBookTests
     }
 }
 
-// M2: AdoptionsWithTextbookMetadata (002 Api/).
+// AdoptionsWithTextbookMetadata (002 Api/).
 public class UniverseModelAdoptionTests
 {
     private static AdoptionsWithTextbookMetadata Meta(Textbook textbook, decimal extraCost = 0) =>
@@ -184,7 +184,7 @@ public class UniverseModelAdoptionTests
     }
 }
 
-// M3: course identifiers (Core/CourseModel.cs, Api/CourseIdentifierRequest.cs).
+// Course identifiers (Core/CourseModel.cs, Api/CourseIdentifierRequest.cs).
 public class UniverseModelCourseIdentifierTests
 {
     [Fact]
@@ -202,7 +202,7 @@ public class UniverseModelCourseIdentifierTests
     }
 }
 
-// M4: AutoAccessChargeResponse mapping (Api/AutoAccessChargeResponse.cs).
+// AutoAccessChargeResponse mapping (Api/AutoAccessChargeResponse.cs).
 public class UniverseModelAutoAccessTests
 {
     [Fact]

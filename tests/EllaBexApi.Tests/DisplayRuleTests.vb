@@ -3,7 +3,7 @@ Imports EllaBex.Api.Tickets
 Imports EllaBex.Api.Users
 Imports Xunit
 
-' E3: TicketType.FullName, Service.CompositeName and User.AlertEmail.
+' TicketType.FullName, Service.CompositeName and User.AlertEmail.
 Public Class DisplayRuleTests
     <Fact>
     Public Sub DisplayNamesFollowTheirRules()

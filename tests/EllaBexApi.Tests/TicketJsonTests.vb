@@ -3,7 +3,7 @@ Imports EllaBex.Api.Tickets
 Imports Newtonsoft.Json
 Imports Xunit
 
-' E1: the ticket 003's EllaBexBusiness posts, written and read back with Newtonsoft.
+' The ticket 003's EllaBexBusiness posts, written and read back with Newtonsoft.
 Public Class TicketJsonTests
     <Fact>
     Public Sub TicketWithAttributesSurvivesJsonRoundTrip()

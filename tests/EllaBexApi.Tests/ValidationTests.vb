@@ -3,7 +3,7 @@ Imports EllaBex.Api.Crm
 Imports EllaBex.Api.WorkflowEngine
 Imports Xunit
 
-' E2: Crm.Activity.Validate, Crm.EmailActivity.Validate and WorkflowValidationMessage.
+' Crm.Activity.Validate, Crm.EmailActivity.Validate and WorkflowValidationMessage.
 Public Class ValidationTests
     Private Shared Function ValidActivity() As Activity
         Return New Activity With {
