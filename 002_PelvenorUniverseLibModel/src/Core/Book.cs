@@ -248,9 +248,9 @@ namespace Pelvenor.UniverseLib.Model.Core
 
             try
             {
-                var a = Dimensions.Split('x');
-                var b = a.Select(int.Parse).Min();
-                return (double)((double)b / 100);
+                var dimensionParts = Dimensions.Split('x');
+                var smallestDimension = dimensionParts.Select(int.Parse).Min();
+                return (double)smallestDimension / 100;
             }
             catch (Exception)
             {
