@@ -30,12 +30,12 @@ namespace UniverseLib.Service
             {
                 // Endpoint validation is turned off, so the token endpoint in the discovery
                 // document may sit on a different host or authority than the metadata address.
-                using var tclient = new HttpClient();
-                var doc = await tclient.GetDiscoveryDocumentAsync(new DiscoveryDocumentRequest { Address = _settings.GetMetaDataAddress(), Policy = { ValidateEndpoints = false } });
+                using var tokenClient = new HttpClient();
+                var doc = await tokenClient.GetDiscoveryDocumentAsync(new DiscoveryDocumentRequest { Address = _settings.GetMetaDataAddress(), Policy = { ValidateEndpoints = false } });
 
                 // A failed token request is not checked here; the returned AccessToken is passed
                 // on as it is.
-                var response = await tclient.RequestClientCredentialsTokenAsync(new ClientCredentialsTokenRequest { Address = doc.TokenEndpoint, ClientId = _settings.GetClientId(), ClientSecret = _settings.GetClientSecret() });
+                var response = await tokenClient.RequestClientCredentialsTokenAsync(new ClientCredentialsTokenRequest { Address = doc.TokenEndpoint, ClientId = _settings.GetClientId(), ClientSecret = _settings.GetClientSecret() });
                 return response.AccessToken;
             }
             catch
@@ -46,8 +46,7 @@ namespace UniverseLib.Service
 
         public async Task<string> GetAccessTokenFromCache()
         {
-            string token = null;
-            return token;
+            return null;
         }
 
         public HttpClient GetClient(string url)

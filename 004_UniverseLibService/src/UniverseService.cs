@@ -10,16 +10,12 @@ namespace UniverseLib.Service
             var client = new OAuthClient(settings);
             // The Refit client sends through an OAuthClient built from the same settings, so
             // authorized calls fetch tokens with these credentials.
-            IUniverseServiceClient Usc =
-                RestService.For<IUniverseServiceClient>(client.GetClient(settings.GetApiUrl()));
-            return Usc;
+            return RestService.For<IUniverseServiceClient>(client.GetClient(settings.GetApiUrl()));
         }
 
         public IUniverseServiceClient GetUniverseService(OAuthClient client)
         {
-            IUniverseServiceClient Usc =
-                RestService.For<IUniverseServiceClient>(client.GetClient());
-            return Usc;
+            return RestService.For<IUniverseServiceClient>(client.GetClient());
         }
 
         /// <summary>
