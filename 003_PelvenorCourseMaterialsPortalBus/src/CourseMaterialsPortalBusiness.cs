@@ -613,24 +613,23 @@ namespace Pelvenor.CourseMaterialsPortal.Business
                 // result is needed.
                 Task<List<Services.AutoAccess.Ebook>> autoAccessEbooksTask = autoAccessService.GetEbook(term, "","","");
 
-                List<UniverseLib.Model.Api.CourseIdentifierRequest> tmp = courseList.Select(x => new UniverseLib.Model.Api.CourseIdentifierRequest
+                List<UniverseLib.Model.Api.CourseIdentifierRequest> courseIdentifiers = courseList.Select(x => new UniverseLib.Model.Api.CourseIdentifierRequest
                 {
                     Term = x.Term,
                     Dept = x.Department,
                     Course = x.Course,
                     Section = x.Section
                 }).ToList();
-                var o = JsonConvert.SerializeObject(tmp);
-                Task<List<UniverseLib.Model.Core.AdoptionWithTextbook>> courseRequestResults = universeService.GetAdoptionsWithTextbooksAsync(tmp);
+                Task<List<UniverseLib.Model.Core.AdoptionWithTextbook>> courseRequestResults = universeService.GetAdoptionsWithTextbooksAsync(courseIdentifiers);
 
-                List<Services.ProvidedMaterials.ProvidedMaterialsModel> students =
+                List<Services.ProvidedMaterials.ProvidedMaterialsModel> providedMaterials =
                     (await providedMaterialsService.GetProvidedMaterialsAsync(inumber, term)).Data;
 
                 StudentEnrolledCourseStatusRequest request = new StudentEnrolledCourseStatusRequest()
                 {
                     Inumber = inumber,
                     Courses = courseList,
-                    ProvidedMaterials = students
+                    ProvidedMaterials = providedMaterials
                 };
 
                 List<UniverseLib.Model.Core.AdoptionWithTextbook> adoptionsWithBooks = await courseRequestResults;
@@ -640,11 +639,11 @@ namespace Pelvenor.CourseMaterialsPortal.Business
 
                 List<Services.AutoAccess.Ebook> listOfEbooks = await autoAccessEbooksTask;
 
-                List<StudentEnrolledCourseStatusRequest> tmpList = new List<StudentEnrolledCourseStatusRequest>();
-                tmpList.Add(request);
+                List<StudentEnrolledCourseStatusRequest> requests = new List<StudentEnrolledCourseStatusRequest>();
+                requests.Add(request);
                 // Wraps the single request in a list to reuse the batch routine, then returns the
                 // first result's statuses.
-                return GetStudentEnrolledCourseStatus(tmpList, term, adoptionsWithBooks, listOfEbooks.ToList()).FirstOrDefault()?.CourseStatus;
+                return GetStudentEnrolledCourseStatus(requests, term, adoptionsWithBooks, listOfEbooks.ToList()).FirstOrDefault()?.CourseStatus;
             }
             catch (Exception e)
             {
@@ -695,7 +694,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business
             return requests;
         }
 
-        public List<StudentEnrolledCourseStatusRequest> GetStudentEnrolledCourseStatus(List<StudentEnrolledCourseStatusRequest> requests, string term, List<UniverseLib.Model.Core.AdoptionWithTextbook> isbns, List<Services.AutoAccess.Ebook> listOfEbooks)
+        public List<StudentEnrolledCourseStatusRequest> GetStudentEnrolledCourseStatus(List<StudentEnrolledCourseStatusRequest> requests, string term, List<UniverseLib.Model.Core.AdoptionWithTextbook> adoptions, List<Services.AutoAccess.Ebook> listOfEbooks)
         {
             foreach (StudentEnrolledCourseStatusRequest request in requests)
             {
@@ -720,7 +719,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business
                     stat.SatisfiedIsbnList = new CourseMaterialCollection();
                     stat.MissingIsbnList = new CourseMaterialCollection();
 
-                    List<UniverseLib.Model.Core.AdoptionWithTextbook> adoptionsWithBooks = isbns.Where(m => m.CourseRequestItem.Term == term && m.CourseRequestItem.Course == stat.Course && m.CourseRequestItem.Dept == stat.Department && m.CourseRequestItem.Section == stat.Section).ToList();
+                    List<UniverseLib.Model.Core.AdoptionWithTextbook> adoptionsWithBooks = adoptions.Where(m => m.CourseRequestItem.Term == term && m.CourseRequestItem.Course == stat.Course && m.CourseRequestItem.Dept == stat.Department && m.CourseRequestItem.Section == stat.Section).ToList();
                     // Gives the same result for every section of a request, since it depends only
                     // on the student.
                     List<Services.ProvidedMaterials.ProvidedMaterialsModel> providedMaterialsForStudent = request.ProvidedMaterials.Where(m => m.Inumber == request.Inumber).ToList();
@@ -732,31 +731,31 @@ namespace Pelvenor.CourseMaterialsPortal.Business
                     // Each required adoption lands in exactly one bucket. Items whose author
                     // contains "NTR" or whose title contains "Estimated" or "iLearn" are skipped,
                     // so they can neither add to completion nor block it.
-                    foreach (var isbn in adoptionsWithBooks)
+                    foreach (var adoption in adoptionsWithBooks)
                     {
-                        if (!isbn.Textbook.Author.Contains("NTR") && !isbn.Textbook.Title.Contains("Estimated") && !isbn.Textbook.Title.Contains("iLearn"))
+                        if (!adoption.Textbook.Author.Contains("NTR") && !adoption.Textbook.Title.Contains("Estimated") && !adoption.Textbook.Title.Contains("iLearn"))
                         {
                             // Class "220" items always go on the digital list, tagged with that
                             // class code, whatever their digital option says.
-                            if (isbn.Textbook.NewClass == "220")
+                            if (adoption.Textbook.NewClass == "220")
                             {
                                 stat.DigitalIsbnList.Add(new CourseMaterial
                                 {
-                                    Isbn = isbn.Textbook.Isbn,
-                                    Title = isbn.Textbook.Title,
+                                    Isbn = adoption.Textbook.Isbn,
+                                    Title = adoption.Textbook.Title,
                                     ClassCode = "220"
                                 });
                             }
-                            else if (!isbn.Textbook.hasDigitalOption && listOfEbooks.FirstOrDefault(x => x.Isbn == isbn.Textbook.Isbn) == null)
+                            else if (!adoption.Textbook.hasDigitalOption && listOfEbooks.FirstOrDefault(x => x.Isbn == adoption.Textbook.Isbn) == null)
                             {
                                 CourseMaterial textbook = new CourseMaterial
                                 {
-                                    Isbn = isbn.Textbook.Isbn,
-                                    Title = isbn.Textbook.Title
+                                    Isbn = adoption.Textbook.Isbn,
+                                    Title = adoption.Textbook.Title
                                 };
                                 stat.RequiredIsbnList.Add(textbook);
                                 //if we do not have that isbn required for this request
-                                if (!isbnListString.Contains(isbn.Textbook.Isbn))
+                                if (!isbnListString.Contains(adoption.Textbook.Isbn))
                                 {
                                     complete = false;
                                     stat.MissingIsbnList.Add(textbook);
@@ -766,8 +765,8 @@ namespace Pelvenor.CourseMaterialsPortal.Business
                             {
                                 stat.DigitalIsbnList.Add(new CourseMaterial
                                 {
-                                    Isbn = isbn.Textbook.Isbn,
-                                    Title = isbn.Textbook.Title
+                                    Isbn = adoption.Textbook.Isbn,
+                                    Title = adoption.Textbook.Title
                                 });
                             }
                         }
@@ -1071,9 +1070,6 @@ namespace Pelvenor.CourseMaterialsPortal.Business
 
             using (var client = ServiceHelper.GetRegistrationServiceClient())
             {
-                var year = term.Substring(0, 2);
-                year = "20" + year;
-
                 return GetSessionFromTerm(term, client);
             }
         }
@@ -1285,19 +1281,19 @@ namespace Pelvenor.CourseMaterialsPortal.Business
 
             // True once the term's pull date has passed. From then on no new address task is
             // created.
-            bool code = (config.PullDate <= DateTime.Now);
+            bool pullDatePassed = (config.PullDate <= DateTime.Now);
 
             var tasks = GetTasksByInumber(student.Inumber, term);
 
             //Update Milestone
             if (hasPhysicalBooks && notFound)
             {
-                if (code)
+                if (pullDatePassed)
                 {
-                    var completetedTask = tasks.Where(x => x.Action == "EnterAddress" && x.Term == term && x.DateCompleted != null).ToList();
-                    if (completetedTask.Any())
+                    var completedTasks = tasks.Where(x => x.Action == "EnterAddress" && x.Term == term && x.DateCompleted != null).ToList();
+                    if (completedTasks.Any())
                     {
-                        DeletePortalTasks(completetedTask);
+                        DeletePortalTasks(completedTasks);
                     }
                 }
                 else if (!tasks.Where(x => x.Action == "EnterAddress" && x.DateCompleted == null).ToList().Any())
@@ -1590,12 +1586,12 @@ namespace Pelvenor.CourseMaterialsPortal.Business
         {
             using (CourseMaterialsModel db = new CourseMaterialsModel())
             {
-                var us = db.SubsidizedStudents.Find(subsidizedStudentId);
-                if (us == null)
+                var student = db.SubsidizedStudents.Find(subsidizedStudentId);
+                if (student == null)
                 {
                     throw new Exception("Student does not exist");
                 }
-                us.States.Add(state);
+                student.States.Add(state);
                 db.SaveChanges();
             }
         }
