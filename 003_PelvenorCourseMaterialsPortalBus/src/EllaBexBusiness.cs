@@ -22,8 +22,8 @@ namespace Pelvenor.CourseMaterialsPortal.Business
         /// </summary>
         public async Task<int> CreateInternationalFlatRateTicket(string inumber, string description)
         {
-            var tdHelper = new EllaBexHelper();
-            var users = await tdHelper.GetUsersBySearchTerm(inumber, 20);
+            var ellaBexHelper = new EllaBexHelper();
+            var users = await ellaBexHelper.GetUsersBySearchTerm(inumber, 20);
             // The helper returns null on request or JSON failure; that case and an empty result
             // both end in the throw.
             if (users == null || !users.Any())
@@ -74,7 +74,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business
                 StatusID = NEW_STATUS,
                 Attributes = attributes,
             };
-            var createdTicket = await tdHelper.CreateTicket(ticket);
+            var createdTicket = await ellaBexHelper.CreateTicket(ticket);
             if (createdTicket != null)
             {
                 AddTicketStateToStudent(inumber, createdTicket);

@@ -29,14 +29,14 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Entities
         /// <summary>
         /// Fails only on an empty or null transaction ID, and then leaves every field unchanged.
         /// </summary>
-        public Result EnrollmentChargedSuccessfully(string postvstid, decimal total, DateTime chargeDate)
+        public Result EnrollmentChargedSuccessfully(string posVstId, decimal total, DateTime chargeDate)
         {
-            if (string.IsNullOrEmpty(postvstid))
+            if (string.IsNullOrEmpty(posVstId))
             {
                 return Result.Failure("PosVstId is null or empty");
             }
 
-            PosVstId = postvstid;
+            PosVstId = posVstId;
             Total = total;
             DateCharged = chargeDate;
             return Result.Success();

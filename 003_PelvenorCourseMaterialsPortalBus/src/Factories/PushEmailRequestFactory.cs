@@ -96,10 +96,10 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Factories
         public string CreateHtmlRefundTable(List<Enrollment> refundList)
         {
             var html = new StringBuilder();
-            foreach (var student in refundList)
+            foreach (var enrollment in refundList)
             {
                 // Refund amounts are shown negated, so a Total of 12.5 prints as "-12.5".
-                html.Append($"<TR><TD>-{student.Total.ToString("0.##")}</TD><TD>{student.GetCourseAsString()}</TD></TR>\n");
+                html.Append($"<TR><TD>-{enrollment.Total.ToString("0.##")}</TD><TD>{enrollment.GetCourseAsString()}</TD></TR>\n");
             }
             return html.ToString();
         }
@@ -111,13 +111,13 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Factories
         /// </summary>
         public PushEmailRequest CreateRefundEmail(List<Enrollment> refundList)
         {
-            var student = refundList.FirstOrDefault();
+            var firstEnrollment = refundList.FirstOrDefault();
             string subject = $"{_subject_template} Refunds";
             string body = _body_template_refund
-                .Replace("#Name#", student.SubsidizedStudent.Name)
-                .Replace("#TERM#", TermService.GetTermNameFromTerm(student.GetTerm()))
+                .Replace("#Name#", firstEnrollment.SubsidizedStudent.Name)
+                .Replace("#TERM#", TermService.GetTermNameFromTerm(firstEnrollment.GetTerm()))
                 .Replace("#CHARGE_TABLE#", CreateHtmlRefundTable(refundList));
-            string to = student.SubsidizedStudent.EmailAddress.Contains("@university.example") ? student.SubsidizedStudent.EmailAddress : student.SubsidizedStudent.EmailAddress + "@university.example";
+            string to = firstEnrollment.SubsidizedStudent.EmailAddress.Contains("@university.example") ? firstEnrollment.SubsidizedStudent.EmailAddress : firstEnrollment.SubsidizedStudent.EmailAddress + "@university.example";
 
             return new PushEmailRequest(new string[] { to }, _from, subject, body);
         }

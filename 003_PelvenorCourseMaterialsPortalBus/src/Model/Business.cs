@@ -290,7 +290,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Model
 
             // Only whether this is null matters. A null marks unsatisfied physical items "Missing
             // Address" while the ship date has not passed.
-            var hasCurrentAddress = business.GetMostUpdatedShippingAddressByInumber(Inumber, semesterConfig.TermToUse);
+            var currentAddress = business.GetMostUpdatedShippingAddressByInumber(Inumber, semesterConfig.TermToUse);
             var materials = new List<StudentEnrolledCourseMaterial>();
             //All materials are included in the online course
             if (!RequiredIsbnList.Any() && !DigitalIsbnList.Any())
@@ -342,7 +342,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Model
                         }
                         else
                         {
-                            physicalMat.Status = hasCurrentAddress == null ? "Missing Address" : "Pending";
+                            physicalMat.Status = currentAddress == null ? "Missing Address" : "Pending";
                         }
 
                     }
@@ -475,9 +475,9 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Model
 
     public class StudentStateCollection : Collection<StudentState>
     {
-        public void Add(ICollection<StudentState> settings)
+        public void Add(ICollection<StudentState> states)
         {
-            foreach (var s in settings)
+            foreach (var s in states)
             {
                 Add(s);
             }
@@ -534,9 +534,9 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Model
         /// <summary>
         /// Leaves ErrorMessage from any earlier failure in place.
         /// </summary>
-        public void UpdateCharge(bool charge, string vstId)
+        public void UpdateCharge(bool chargeCompleted, string vstId)
         {
-            ChargeCompleted = charge;
+            ChargeCompleted = chargeCompleted;
             UniverseChargeId = vstId;
         }
 

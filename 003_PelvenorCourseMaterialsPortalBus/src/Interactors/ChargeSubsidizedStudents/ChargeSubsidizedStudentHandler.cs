@@ -109,8 +109,8 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.ChargeSubsidizedSt
     {
       // Grouped by Inumber so each student gets one event covering all their successful charges. A
       // failed publish is logged and the remaining students still get theirs.
-      var successFulCharges = charges.ChargeResults.Where(x => x.ChargeCompleted).GroupBy(x => x.Inumber, g => g).ToList();
-      foreach (var s in successFulCharges)
+      var successfulCharges = charges.ChargeResults.Where(x => x.ChargeCompleted).GroupBy(x => x.Inumber, g => g).ToList();
+      foreach (var s in successfulCharges)
       {
         try
         {
@@ -128,18 +128,18 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.ChargeSubsidizedSt
     /// </summary>
     private async Task ProcessChargeResultsAsync(ChargeStudentsResponse data, List<Enrollment> enrollmentList)
     {
-      var successFulCharges = data.ChargeResults.Where(x => x.ChargeCompleted).ToList();
-      foreach (var response in successFulCharges)
+      var successfulCharges = data.ChargeResults.Where(x => x.ChargeCompleted).ToList();
+      foreach (var chargedStudent in successfulCharges)
       {
         // Matches on Inumber, Crf and active status. With duplicates, only the first match is
         // marked.
-        var enrollment = enrollmentList.Find(x => x.SubsidizedStudent.Inumber == response.Inumber && x.Crf == response.Crf && x.Status == (int)EnrollmentStatus.Active);
+        var enrollment = enrollmentList.Find(x => x.SubsidizedStudent.Inumber == chargedStudent.Inumber && x.Crf == chargedStudent.Crf && x.Status == (int)EnrollmentStatus.Active);
         if (enrollment == null)
         {
           Log.Error("Could not find enrollments for {enrollment}", enrollment);
           continue;
         }
-        enrollment.EnrollmentChargedSuccessfully(response.UniverseChargeId, response.AmountToCharge, DateTime.Now);
+        enrollment.EnrollmentChargedSuccessfully(chargedStudent.UniverseChargeId, chargedStudent.AmountToCharge, DateTime.Now);
       }
 
       await _context.SaveChangesAsync();

@@ -122,10 +122,10 @@ public class RefundSubsidizedStudentsRequest : IRequest<Result<RefundSubsidizedS
 
         private async Task<Result<RefundResult>> RefundEnrollmentsAsync(List<Enrollment> enrollmentsToRefund)
         {
-            var retunRequests = enrollmentsToRefund.Select(x => new ReturnRequest(x.PosVstId)).ToList();
+            var returnRequests = enrollmentsToRefund.Select(x => new ReturnRequest(x.PosVstId)).ToList();
             var successfulRequests = new List<ReturnRequest>();
             var failedRequests = new List<ReturnRequest>();
-            foreach (var request in retunRequests)
+            foreach (var request in returnRequests)
             {
                 try
                 {

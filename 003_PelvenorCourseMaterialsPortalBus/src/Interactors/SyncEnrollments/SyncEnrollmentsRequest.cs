@@ -75,7 +75,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncEnrollments
 						.Tap(r => { 
 							foreach (var list in r)
 							{
-								SyncStudentEnrollmentsAsync(list.Student, list.Items, workItem);
+								SyncStudentEnrollments(list.Student, list.Items, workItem);
 							}
 
 							// Adds and drops for joined students are saved before the second pass
@@ -117,7 +117,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncEnrollments
 				enrollment.Status = (int) EnrollmentModel.EEnrollmentStatus.Dropped;
 			}
 
-			private Result SyncStudentEnrollmentsAsync(SubsidizedStudent student, IEnumerable<EnrollmentModel> enrollments, WorkItem workItem)
+			private Result SyncStudentEnrollments(SubsidizedStudent student, IEnumerable<EnrollmentModel> enrollments, WorkItem workItem)
 			{
 				try
 				{

@@ -59,7 +59,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.SyncSubsidizedStud
             private const string VHOST = "CourseMaterial";
             private const string ROUTING_KEY = "subsidized.student.added";
             private const string NAME = "CourseMaterials";
-            private const string P = "<PASSWORD>";
+            private const string PASSWORD = "<PASSWORD>";
 
             /// <summary>
             /// Used when the property or its Value is null. It must stay parseable by

@@ -75,18 +75,18 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Tasks.ChargeTenPercentActiveSe
             throw new ArgumentNullException("Active Semester can not be null");
         }
 
-        private static List<Block> GetBlocksToCharge(DateTime today , Semester semesters)
+        private static List<Block> GetBlocksToCharge(DateTime today , Semester semester)
         {            
             var blocks = new List<Block>();            
             // Before the second block starts, and always for terms ending in "4", the first and
             // full blocks are charged. Otherwise only the second block is, so the list is never
             // empty.
-            if (today < semesters.SecondBlockStartDate || semesters.TermToUse.EndsWith("4"))
+            if (today < semester.SecondBlockStartDate || semester.TermToUse.EndsWith("4"))
             {
                 blocks.Add(Block.FirstBlock);
                 blocks.Add(Block.FullBlock);
             }
-            else if (today >= semesters.SecondBlockStartDate)
+            else if (today >= semester.SecondBlockStartDate)
             {
                 blocks.Add(Block.SecondBlock);
             }

@@ -28,14 +28,14 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Tasks.EmailChargedStudentsForS
         {
             // A precomputed StudentResponse is reused. Otherwise the list is rebuilt with a
             // freshly fetched cut-off rate.
-            var db = request?.StudentResponse ?? await GetStudentsToCharge(request.Semester, request.Blocks);
+            var studentsToCharge = request?.StudentResponse ?? await GetStudentsToCharge(request.Semester, request.Blocks);
 
             var body = GetEmailBody();
             // The term name is filled in once for all mails, and a null name becomes empty. #Name#
             // and #CHARGE_TABLE# are replaced per student below.
             body = body.Replace("#TERM#", TermService.GetTermNameFromTerm(request.Semester.TermToUse) ?? "");
             var emailRequestList = new List<SendEmailRequest>();
-            foreach(var charge in db.Valid)
+            foreach(var charge in studentsToCharge.Valid)
             {
                 var emailRequest = new SendEmailRequest()
                 {

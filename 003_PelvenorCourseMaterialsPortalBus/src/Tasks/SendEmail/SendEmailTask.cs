@@ -19,7 +19,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Tasks.SendEmail
         static readonly string RABBIT_SERVER = ConfigurationManager.AppSettings["RabbitHost"] ?? @"10.9.163.98";
         static readonly string VHOST = ConfigurationManager.AppSettings["RabbitVirtualHost"] ?? "CourseMaterial";
         static readonly string NAME = ConfigurationManager.AppSettings["RabbitUser"] ?? "CourseMaterials";
-        static readonly string P = ConfigurationManager.AppSettings["RabbitPassword"] ?? "YOUR-RABBITMQ-PASSWORD";
+        static readonly string PASSWORD = ConfigurationManager.AppSettings["RabbitPassword"] ?? "YOUR-RABBITMQ-PASSWORD";
         public SendEmailTask(IRabbitFactory rabbitFactory)
         {
             _rabbitFactory = rabbitFactory;
@@ -31,7 +31,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Tasks.SendEmail
         /// </summary>
         public async Task<SendEmailTaskResponse> RunAsync(SendEmailTaskRequest request)
         {
-            using (IConnection connection = _rabbitFactory.CreateRabbitFactory(RABBIT_SERVER, VHOST, NAME, P).CreateConnection())
+            using (IConnection connection = _rabbitFactory.CreateRabbitFactory(RABBIT_SERVER, VHOST, NAME, PASSWORD).CreateConnection())
             using (IModel channel = connection.CreateModel())
             {
                 foreach (var sendEmailRequest in request.EmailRequests)
