@@ -62,7 +62,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
             // Both quotas are raised to Int32.MaxValue (2147483647) so large responses are not
             // rejected by the default limit. They are kept equal because buffered transfer
             // requires that.
-            Binding.MaxReceivedMessageSize = 2147483647;
+            Binding.MaxReceivedMessageSize = Int32.MaxValue;
             Binding.MaxBufferSize = Int32.MaxValue;
             // An http address (a stand-in service) gets plain SOAP over HTTP with the same limits.
             HttpBinding = new BasicHttpBinding { MaxReceivedMessageSize = Binding.MaxReceivedMessageSize, MaxBufferSize = Binding.MaxBufferSize };
@@ -148,7 +148,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
             // must be set before the channel opens.
             foreach (var operation in client.Endpoint.Contract.Operations)
             {
-                var dataContractBehavior = operation.Behaviors.Find<DataContractSerializerOperationBehavior>() as DataContractSerializerOperationBehavior;
+                var dataContractBehavior = operation.Behaviors.Find<DataContractSerializerOperationBehavior>();
                 dataContractBehavior.MaxItemsInObjectGraph = int.MaxValue;
             }
 
@@ -167,7 +167,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
 
             foreach (var operation in client.Endpoint.Contract.Operations)
             {
-                var dataContractBehavior = operation.Behaviors.Find<DataContractSerializerOperationBehavior>() as DataContractSerializerOperationBehavior;
+                var dataContractBehavior = operation.Behaviors.Find<DataContractSerializerOperationBehavior>();
                 dataContractBehavior.MaxItemsInObjectGraph = int.MaxValue;
             }
 
@@ -182,7 +182,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
 
             foreach (var operation in client.Endpoint.Contract.Operations)
             {
-                var dataContractBehavior = operation.Behaviors.Find<DataContractSerializerOperationBehavior>() as DataContractSerializerOperationBehavior;
+                var dataContractBehavior = operation.Behaviors.Find<DataContractSerializerOperationBehavior>();
                 dataContractBehavior.MaxItemsInObjectGraph = int.MaxValue;
             }
 
@@ -205,7 +205,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
 
             foreach (var operation in client.Endpoint.Contract.Operations)
             {
-                var dataContractBehavior = operation.Behaviors.Find<DataContractSerializerOperationBehavior>() as DataContractSerializerOperationBehavior;
+                var dataContractBehavior = operation.Behaviors.Find<DataContractSerializerOperationBehavior>();
                 dataContractBehavior.MaxItemsInObjectGraph = int.MaxValue;
             }
 
@@ -228,7 +228,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Helpers
 
             foreach (var operation in client.Endpoint.Contract.Operations)
             {
-                var dataContractBehavior = operation.Behaviors.Find<DataContractSerializerOperationBehavior>() as DataContractSerializerOperationBehavior;
+                var dataContractBehavior = operation.Behaviors.Find<DataContractSerializerOperationBehavior>();
                 dataContractBehavior.MaxItemsInObjectGraph = int.MaxValue;
             }
 

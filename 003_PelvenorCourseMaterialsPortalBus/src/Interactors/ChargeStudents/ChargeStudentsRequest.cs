@@ -83,7 +83,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Interactors.ChargeStudents
             
             // The fee object is shared by all students, so its Amount must be set right before
             // each transaction request is built.
-            fee.Amount = (double) (double) student.AmountToCharge;
+            fee.Amount = (double) student.AmountToCharge;
             CreateTransactionRequest transactionRequest = CreateTransactionRequestFactory.Create(student.Inumber, student.Name, fee, student.Crf);
             request.ChargeStudentPresenter.AnnounceMessage($"Charging {student.Inumber} {student.Name}\t\t{student.AmountToCharge} credits:{student.TotalCredits} bill:{student.BillType} percredit:{student.PerCreditTuitionAmount}");
 
