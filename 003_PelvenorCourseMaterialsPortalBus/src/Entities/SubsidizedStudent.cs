@@ -52,7 +52,7 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Entities
             
             // Enrollments is a virtual navigation property, so this may trigger a lazy load.
             return Enrollments
-                .Where(x => x.Crf.StartsWith(term) && String.IsNullOrEmpty(x.PosVstId) && x.Status == 1 && x.NumberOfCredits > 0)
+                .Where(x => x.Crf.StartsWith(term) && String.IsNullOrEmpty(x.PosVstId) && x.Status == (int)Model.EnrollmentStatus.Active && x.NumberOfCredits > 0)
                 .ToList();
 
         }

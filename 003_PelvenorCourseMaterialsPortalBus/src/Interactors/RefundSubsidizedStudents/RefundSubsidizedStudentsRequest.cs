@@ -39,7 +39,7 @@ public class RefundSubsidizedStudentsRequest : IRequest<Result<RefundSubsidizedS
                 // and a PosVstId. The PosVstId is sent for reversal and is also the key matched
                 // back to each outcome.
                 List<Enrollment> enrollmentList = _model.Enrollments.Include(x => x.SubsidizedStudent)
-                    .Where(x => x.Crf.StartsWith(request.WorkItem.Term) && x.Status == 0 && x.DateReturned == null && !string.IsNullOrEmpty(x.PosVstId)).ToList();
+                    .Where(x => x.Crf.StartsWith(request.WorkItem.Term) && x.Status == (int)EnrollmentModel.EEnrollmentStatus.Dropped && x.DateReturned == null && !string.IsNullOrEmpty(x.PosVstId)).ToList();
                 if (enrollmentList.Count == 0)
                 {
                     response.Message = "Nothing to process.";

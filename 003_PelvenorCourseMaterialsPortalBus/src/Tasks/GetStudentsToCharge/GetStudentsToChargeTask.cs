@@ -183,11 +183,10 @@ namespace Pelvenor.CourseMaterialsPortal.Business.Tasks.GetStudentsToCharge
             foreach (var charge in studentList)
             {
                 charge.TotalCredits = Convert.ToInt16(classes.Where(x => x.PersonClass.INumber == charge.Inumber && sessionList.Contains(x.PersonClass.ClassSection.SubSession)).Sum(x => x.PersonClass.Credit));
-                // This is the same twelve-credit cap as _creditChargeCap, so 15 enrolled credits
-                // are billed as 12.
-                if (charge.TotalCredits > 12)
+                // Capped at _creditChargeCap, so 15 enrolled credits are billed as 12.
+                if (charge.TotalCredits > _creditChargeCap)
                 {
-                    charge.TotalCredits = 12;
+                    charge.TotalCredits = _creditChargeCap;
                 }
             }
         }
