@@ -109,7 +109,7 @@ namespace Pelvenor.CourseMaterialsPortal.ChargeService
                 }),
                 new Arg("email-ten-percent", "queue the ten-percent notices of term=TERM (default: active) block=BLOCK[,BLOCK] (default: all)", async args =>
                 {
-                    var response = await new EmailChargedStudentsForSemesterTask(FixtureFactory.CreateFixture())
+                    await new EmailChargedStudentsForSemesterTask(FixtureFactory.CreateFixture())
                         .RunAsync(new EmailChargedStudentsForSemesterTaskRequest { Semester = await Semester(adoption, args), Blocks = Blocks(args) });
                     Log.Information("Queued the ten-percent notices");
                 }),
