@@ -111,11 +111,7 @@ namespace Pelvenor.UniverseLib.Model.Core
         }
         public int Compare(Book a, Book b)
         {
-            if (string.Equals(a.Isbn, b.Isbn))
-            {
-                return 0;
-            }
-            return string.CompareOrdinal(a.Isbn, b.Isbn);
+            return a.CompareTo(b);
         }
         /// <summary>
         /// An ISBN in any of the four lists counts as no text required; so does an author of "ntr"
